@@ -15,7 +15,7 @@ Public Class set_pass
             Exit Sub
         End If
 
-        reg = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\FP", True)
+        reg = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\FP")
         oldpass = reg.GetValue("d", "none")
         passw = XorString(TextBox1.Text, "sdfjbds")
 

@@ -1,0 +1,3 @@
+Public Class pass
+
+End Class
