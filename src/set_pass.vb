@@ -16,15 +16,19 @@ Public Class set_pass
         End If
 
         reg = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\FP")
-        oldpass = reg.GetValue("d", "none")
-        passw = XorString(TextBox1.Text, "sdfjbds")
+        Try
+            oldpass = reg.GetValue("d", "none")
+            passw = XorString(TextBox1.Text, "sdfjbds")
 
-        reg.SetValue("a", "HJkdfsf12")
-        reg.SetValue("b", "sdfdsmm098")
-        reg.SetValue("c", "9484jf")
-        reg.SetValue("d", passw)
-        reg.SetValue("e", "xfvbmp3")
-        reg.SetValue("f", "vvmoiad03")
+            reg.SetValue("a", "HJkdfsf12")
+            reg.SetValue("b", "sdfdsmm098")
+            reg.SetValue("c", "9484jf")
+            reg.SetValue("d", passw)
+            reg.SetValue("e", "xfvbmp3")
+            reg.SetValue("f", "vvmoiad03")
+        Finally
+            reg.Close()
+        End Try
         MsgBox("New password is set successfully", MsgBoxStyle.Information)
         pass = New pass
         pass.Show()
